@@ -3,6 +3,53 @@ Namespace DatabaseDataSetTableAdapters
     Partial Public Class DataTableAdapter
         Inherits Global.System.ComponentModel.Component
         
+        Private _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        '''<summary>
+        '''The commands of Insert and Update: every column of Data but ID, in the table's order. Update
+        '''finds the row by ID and by each original value (the memo Emergency is not compared), each
+        '''original after its is-null flag, as Update fills them.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Dim connection As New Global.System.Data.OleDb.OleDbConnection(Global.PetHealth.My.MySettings.Default.DatabaseConnectionString)
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
+            Me._adapter.InsertCommand = New Global.System.Data.OleDb.OleDbCommand("", connection)
+            Me._adapter.UpdateCommand = New Global.System.Data.OleDb.OleDbCommand("", connection)
+            Dim names As New Global.System.Collections.Generic.List(Of String)
+            Dim sets As New Global.System.Collections.Generic.List(Of String)
+            Dim wheres As New Global.System.Collections.Generic.List(Of String)
+            wheres.Add("(ID = ?)")
+            For Each column As Global.System.Data.DataColumn In New Global.PetHealth.DatabaseDataSet.DataDataTable().Columns
+                If (column.ColumnName <> "ID") Then
+                    names.Add(column.ColumnName)
+                    sets.Add(column.ColumnName & " = ?")
+                    Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter(column.ColumnName, Global.System.Data.OleDb.OleDbType.VarWChar, 0, column.ColumnName))
+                    Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter(column.ColumnName, Global.System.Data.OleDb.OleDbType.VarWChar, 0, column.ColumnName))
+                End If
+            Next
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_ID", Global.System.Data.OleDb.OleDbType.[Integer], 0, "ID"))
+            For Each name As String In names
+                If (name <> "Emergency") Then
+                    wheres.Add("((? = 1 AND " & name & " IS NULL) OR (" & name & " = ?))")
+                    Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("IsNull_" & name, Global.System.Data.OleDb.OleDbType.[Integer], 0, name))
+                    Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("Original_" & name, Global.System.Data.OleDb.OleDbType.VarWChar, 0, name))
+                End If
+            Next
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO Data (" & String.Join(", ", names) & ") VALUES (" & String.Join(", ", Global.System.Linq.Enumerable.Repeat("?", names.Count)) & ")"
+            Me._adapter.UpdateCommand.CommandText = "UPDATE Data SET " & String.Join(", ", sets) & " WHERE (" & String.Join(" AND ", wheres) & ")"
+        End Sub
+        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Insert, true)>  _

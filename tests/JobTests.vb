@@ -1,0 +1,81 @@
+Imports System.Linq
+Imports PetHealth
+
+''' <summary>The jobs of the main window, each as a user does it.</summary>
+Public Class JobTests
+    Inherits FormTest
+
+    Private Sub Save(ByVal pet As String, ByVal owner As String)
+        Form.PetName.Text = pet
+        Form.OwnerName.Text = owner
+        Form.ButtonSave.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub StartListsTheStoredNames()
+        Insert("DogName", "Rex", "OwnerName", "Ann")
+        Insert("DogName", "Bella", "OwnerName", "Bob")
+        Open()
+        Assert.Equal({"Rex", "Bella"}, Names())
+        Assert.Equal({"General", "Medical", "Grooming", "Emergency"}, Form.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(page) page.Text))
+    End Sub
+
+    <Fact>
+    Public Sub SaveInsertsANewPetThenUpdatesTheLoadedOne()
+        Open()
+        Save("Rex", "Ann")
+        Assert.Equal({"Rex"}, Names())
+        Assert.Equal("Ann", Stored("Rex").Single().OwnerName)
+
+        SelectPet("Rex")
+        Save("Rexy", "Ann Smith")
+        Assert.Equal({"Rexy"}, Names())
+        Assert.Empty(Stored("Rex"))
+        Assert.Equal("Ann Smith", Stored("Rexy").Single().OwnerName)
+    End Sub
+
+    <Fact>
+    Public Sub SelectLoadsTheChosenPet()
+        Insert("DogName", "Rex", "OwnerName", "Ann")
+        Insert("DogName", "Bella", "OwnerName", "Bob", "Breed", "Collie")
+        Open()
+        SelectPet("Bella")
+        Assert.Equal("Collie", Form.Breed.Text)
+        SelectPet("Rex")
+        Assert.Equal("Rex", Form.PetName.Text)
+        Assert.Equal("Ann", Form.OwnerName.Text)
+        Assert.Equal("", Form.Breed.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AddSavesTheShownPetAndClearsTheBoxes()
+        Open()
+        Form.PetName.Text = "Rex"
+        Form.Rabies.Text = "2026-01-05"
+        Dim messages = Answering("OK", Sub() Form.ButtonAdd.PerformClick())
+        Assert.Equal({"New Pet Added.  Please begin entering information"}, messages)
+        Assert.Equal("", Form.PetName.Text)
+        Assert.Equal("", Form.Rabies.Text)
+        Assert.Equal("2026-01-05", Stored("Rex").Single().Rabies)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAnsweredYesRemovesTheShownPet()
+        Open()
+        Save("Rex", "Ann")
+        SelectPet("Rex")
+        Dim messages = Answering("Yes", Sub() Form.ButtonDelete.PerformClick())
+        Assert.Equal({"Are you sure you want to delete this pet?", "Pet Deleted"}, messages)
+        Assert.Empty(Stored("Rex"))
+        Assert.Empty(Names())
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAnsweredNoKeepsThePet()
+        Open()
+        Save("Rex", "Ann")
+        SelectPet("Rex")
+        Answering("No", Sub() Form.ButtonDelete.PerformClick())
+        Assert.Single(Stored("Rex"))
+    End Sub
+End Class
