@@ -1,9 +1,9 @@
 Module FileManip
     Function FilenameFromPath(ByVal Str As String) As String
         Dim Items As Array
-        ' Splits only on backslash, so "C:\Pets\rex.jpg" gives "rex.jpg" and a string without one
-        ' comes back whole.
-        Items = Str.Split("\")
+        ' Splits on backslash and on the system's separator, so "C:\Pets\rex.jpg" and
+        ' "/home/ann/rex.jpg" give "rex.jpg" and a string without one comes back whole.
+        Items = Str.Split("\"c, IO.Path.DirectorySeparatorChar)
         Return (Items(Items.Length - 1))
     End Function
 

@@ -107,7 +107,7 @@ Partial Public Class Main
         Speak.Text = ""
         Shake.Text = ""
         Other.Text = ""
-        Emergency.Text = ""
+        EmergencyNote.Text = ""
         RelativeFriendName.Text = ""
         RelativeFriendPhone.Text = ""
         EmergencyPhone1.Text = ""
@@ -221,7 +221,7 @@ Partial Public Class Main
                 .Item("Speak") = Speak.Text
                 .Item("Shake") = Shake.Text
                 .Item("Other") = Other.Text
-                .Item("Emergency") = Emergency.Text
+                .Item("Emergency") = EmergencyNote.Text
                 ' The relative, friend and emergency phone values come from the Emergency
                 ' tab's controls. Their column names match the box names exactly.
                 .Item("RelativeFriendName") = RelativeFriendName.Text
@@ -236,6 +236,13 @@ Partial Public Class Main
 
         End Try
 
+    End Sub
+
+    'a new row takes the number that the database gave it, so the next save updates that pet
+    Private Sub DataAdapter_RowUpdated(ByVal sender As Object, ByVal e As System.Data.Common.RowUpdatedEventArgs) Handles DataAdapter.RowUpdated
+        If e.StatementType = StatementType.Insert Then
+            e.Row("ID") = New System.Data.OleDb.OleDbCommand("SELECT @@IDENTITY", Conn).ExecuteScalar()
+        End If
     End Sub
 
 End Class

@@ -218,7 +218,7 @@ Partial Public Class Main
                         Other.Text = .Item("Other")
                     End If
                     If Not IsDBNull(.Item("Emergency")) Then
-                        Emergency.Text = .Item("Emergency")
+                        EmergencyNote.Text = .Item("Emergency")
                     End If
                     If Not IsDBNull(.Item("RelativeFriendName")) Then
                         RelativeFriendName.Text = .Item("RelativeFriendName")
@@ -278,6 +278,8 @@ Partial Public Class Main
                     ' delete.
                     Exit Sub
                 End Try
+                ' The deleted pet leaves the boxes too, so no later save stores it again.
+                ClearAll()
                 MsgBox("Pet Deleted")
                 LoadNames()
             End If

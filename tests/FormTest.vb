@@ -87,6 +87,17 @@ Public MustInherit Class FormTest
         Return CInt(CallByName(New DatabaseDataSetTableAdapters.DataTableAdapter(), "Insert", CallType.Method, Values(pairs)))
     End Function
 
+    ''' <summary>The addresses handed to the browser, once it has been handed one.</summary>
+    Protected Function Browsed() As String()
+        Dim log As String = IO.Path.Combine(Folder, "browser.log")
+        Dim waited As Integer = 0
+        Do Until IO.File.Exists(log) OrElse waited > 10000
+            Threading.Thread.Sleep(100)
+            waited += 100
+        Loop
+        Return IO.File.ReadAllLines(log)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Form IsNot Nothing Then Form.Dispose()
         IO.Directory.Delete(Folder, True)

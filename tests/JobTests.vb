@@ -78,4 +78,64 @@ Public Class JobTests
         Answering("No", Sub() Form.ButtonDelete.PerformClick())
         Assert.Single(Stored("Rex"))
     End Sub
+
+    <Fact>
+    Public Sub APhotoIsCopiedBesideTheProgramAndShownAgainWithThePet()
+        Dim name As String = Guid.NewGuid().ToString("N") & ".png"
+        Dim picked As String = IO.Path.Combine(Folder, name)
+        Dim copy As String = FileManip.CurrentDirectory() & name
+        Using picture As New Drawing.Bitmap(7, 5)
+            picture.Save(picked, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Open()
+        Using timer As New Timer With {.Interval = 50}
+            ' The file dialog takes the picked path in its file name box, then Open.
+            AddHandler timer.Tick,
+                Sub()
+                    For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToArray()
+                        dialog.Controls.OfType(Of ComboBox)().First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = picked
+                        dialog.Controls.OfType(Of Button)().First(Function(button) button.Text = "Open").PerformClick()
+                    Next
+                End Sub
+            timer.Start()
+            Form.ButtonAddPic.PerformClick()
+        End Using
+        Try
+            Assert.True(IO.File.Exists(copy))
+            Assert.Equal(New Drawing.Size(7, 5), Form.PictureBox.Image.Size)
+            Form.PetName.Text = "Rex"
+            Form.ButtonSave.PerformClick()
+            Answering("OK", Sub() Form.ButtonAdd.PerformClick())
+            SelectPet("Rex")
+            Assert.Equal(copy, Stored("Rex").Single().PhotoString)
+            Assert.Equal(New Drawing.Size(7, 5), Form.PictureBox.Image.Size)
+        Finally
+            IO.File.Delete(copy)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintWithNoPrinterSaysSo()
+        Open()
+        ' Mono's page setup tells of the missing printer itself and answers Cancel, which ends the print.
+        Assert.Equal({"No printers are installed."}, Answering("OK", Sub() Form.ButtonPrint.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub HelpHandsTheHelpPageToTheBrowser()
+        Open()
+        Form.ButtonHelp.PerformClick()
+        Assert.Equal({"http://www.software-vendor.example/software/help.html"}, Browsed())
+    End Sub
+
+    <Fact>
+    Public Sub CloseSavesTheShownPetThenOpensTheSite()
+        Open()
+        Form.PetName.Text = "Rex"
+        Form.ButtonClose.PerformClick()
+        Assert.Equal({"http://www.companionrecords.example"}, Browsed())
+        Assert.True(Form.IsDisposed)
+        Open()
+        Assert.Equal({"Rex"}, Names())
+    End Sub
 End Class
