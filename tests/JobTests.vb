@@ -80,6 +80,21 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub DeleteOfAPetThatIsNoLongerStoredSaysItFailed()
+        Open()
+        Save("Rex", "Ann")
+        SelectPet("Rex")
+        Dim command = Form.Conn.CreateCommand()
+        command.CommandText = "DELETE FROM Data"
+        Form.Conn.Open()
+        command.ExecuteNonQuery()
+        Form.Conn.Close()
+        Dim messages = Answering("Yes", Sub() Form.ButtonDelete.PerformClick())
+        Assert.Equal({"Are you sure you want to delete this pet?", "Error Clearing The Database."}, messages)
+        Assert.Equal({"Rex"}, Names())
+    End Sub
+
+    <Fact>
     Public Sub APhotoIsCopiedBesideTheProgramAndShownAgainWithThePet()
         Dim name As String = Guid.NewGuid().ToString("N") & ".png"
         Dim picked As String = IO.Path.Combine(Folder, name)
