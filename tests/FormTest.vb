@@ -22,12 +22,11 @@ Public MustInherit Class FormTest
     End Sub
 
     ''' <summary>Makes and shows the main form, which lists the stored names as it loads.</summary>
-    Protected Function Open() As Main
+    Protected Sub Open()
         Form = New Main()
         Form.Show()
         Application.DoEvents()
-        Return Form
-    End Function
+    End Sub
 
     ''' <summary>The names in the Pet list.</summary>
     Protected Function Names() As String()
