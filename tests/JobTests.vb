@@ -132,6 +132,8 @@ Public Class JobTests
     <Fact>
     Public Sub PrintWithNoPrinterSaysSo()
         Open()
+        ' A CUPS server where nothing listens: no printers, even on a machine that has some.
+        Environment.SetEnvironmentVariable("CUPS_SERVER", IO.Path.Combine(Folder, "cups.sock"))
         ' Mono's page setup tells of the missing printer itself and answers Cancel, which ends the print.
         Assert.Equal({"No printers are installed."}, Answering("OK", Sub() Form.ButtonPrint.PerformClick()))
     End Sub
