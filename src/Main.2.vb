@@ -13,7 +13,7 @@ Partial Public Class Main
 
     Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' SaveAll runs first and never sets e.Cancel. Errors from filling or updating the row
-        ' are caught inside SaveAll, so a failed save shows no message and the form still
+        ' are caught inside SaveAll, so a failed save shows its message and the form still
         ' closes.
         SaveAll()
         'open my website!
@@ -42,6 +42,8 @@ Partial Public Class Main
         PetName.Text = ""
         ' The box goes back to the AddPhoto resource rather than Nothing. SaveAll has no image
         ' column, so the picture is never stored in the row.
+        ' The shown picture is let go first, so no file stays open behind it.
+        PictureBox.Image.Dispose()
         PictureBox.Image = My.Resources.AddPhoto
         Address.Text = ""
         HomePhone.Text = ""
@@ -233,7 +235,7 @@ Partial Public Class Main
             'this line updates the database with (hopefully) the new data
             DataAdapter.Update(DataSet.Data)
         Catch
-
+            MsgBox("Error Saving To The Database.")
         End Try
 
     End Sub

@@ -248,6 +248,8 @@ Partial Public Class Main
     ''' Any failure to load FileName shows the AddPhoto placeholder instead of raising an error.
     ''' </summary>
     Public Sub DisplayPic(ByVal FileName As String)
+        ' The shown picture is let go first, so no file stays open behind it.
+        PictureBox.Image.Dispose()
         Try
             PictureBox.Image = Image.FromFile(FileName)
         Catch

@@ -155,4 +155,14 @@ Public Class JobTests
         Open()
         Assert.Equal({"Rex"}, Names())
     End Sub
+
+    <Fact>
+    Public Sub CloseThatCannotSaveSaysSo()
+        Open()
+        Form.PetName.Text = "Rex"
+        ' Longer than the 50 characters of the VetAddress column.
+        Form.VetAddress1.Text = "1234 Long Meadow Road, Suite 200, Springfield, IL 62704"
+        Assert.Equal({"Error Saving To The Database."}, Answering("OK", Sub() Form.ButtonClose.PerformClick()))
+        Browsed()
+    End Sub
 End Class
