@@ -18,9 +18,16 @@ Module FormPrinter
         Pic = New PictureBox
 
         ' Alt+PrintScreen puts the active window on the clipboard; this runs before any dialog
-        ' opens so the form, not a dialog, is captured.
+        ' opens so the form, not a dialog, is captured. Where the clipboard holds no picture of
+        ' it yet, the form is copied from the screen instead.
         SendKeys.SendWait("%{PRTSC}")
         Pic.Image = CType(Clipboard.GetDataObject.GetData(DataFormats.Bitmap), Bitmap)
+        If Pic.Image Is Nothing Then
+            Pic.Image = New Bitmap(TheForm.Width, TheForm.Height)
+            Using Canvas As Graphics = Graphics.FromImage(Pic.Image)
+                Canvas.CopyFromScreen(TheForm.Location, Point.Empty, TheForm.Size)
+            End Using
+        End If
 
         PageSetupDialog1.PageSettings = PrintDocument1.DefaultPageSettings
         PageSetupDialog1.AllowOrientation = True
