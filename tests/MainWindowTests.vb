@@ -1,8 +1,8 @@
 Imports System.Linq
 Imports PetHealth
 
-''' <summary>The jobs of the main window, each as a user does it.</summary>
-Public Class JobTests
+''' <summary>The main window's start and buttons, each used as a user does.</summary>
+Public Class MainWindowTests
     Inherits FormTest
 
     Private Sub Save(ByVal pet As String, ByVal owner As String)

@@ -1,8 +1,8 @@
 Imports System.Linq
 Imports PetHealth
 
-''' <summary>The faults that were seen on the jobs' path, each through the form.</summary>
-Public Class FaultTests
+''' <summary>Each pet's record kept whole through the form: its note, its own row, its deletion.</summary>
+Public Class RecordTests
     Inherits FormTest
 
     <Fact>
