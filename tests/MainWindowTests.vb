@@ -132,6 +132,8 @@ Public Class MainWindowTests
     <Fact>
     Public Sub PrintWithNoPrinterSaysSo()
         Open()
+        ' The window partly past the screen's right edge, where a user may have dragged it.
+        Form.Left = SystemInformation.VirtualScreen.Right - 200
         ' A CUPS server where nothing listens: no printers, even on a machine that has some.
         Environment.SetEnvironmentVariable("CUPS_SERVER", IO.Path.Combine(Folder, "cups.sock"))
         ' Mono's page setup tells of the missing printer itself and answers Cancel, which ends the print.
